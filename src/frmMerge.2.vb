@@ -610,4 +610,11 @@ Partial Public Class frmMerge
 
     End Sub
 
+    ''' <summary>
+    ''' Looks up the school of the county-district code typed beside the button.
+    ''' </summary>
+    Private Sub btnGetSchool_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnGetSchool.Click
+        getSchoolName(txtSchoolCountynum.Text)
+    End Sub
+
 End Class
