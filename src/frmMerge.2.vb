@@ -617,4 +617,62 @@ Partial Public Class frmMerge
         getSchoolName(txtSchoolCountynum.Text)
     End Sub
 
+    ''' <summary>
+    ''' Shows the revenue rows of the data files.
+    ''' </summary>
+    Private Sub btnMergeRevenue_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnMergeRevenue.Click
+        mergeDatafiles(fgMain, TabRev, TabExp)
+    End Sub
+
+    ''' <summary>
+    ''' Shows the expense rows of the data files.
+    ''' </summary>
+    Private Sub btnMergeExp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnMergeExp.Click
+        mergeDatafiles(fgMainExp, TabExp, TabRev)
+    End Sub
+
+    ''' <summary>
+    ''' Replaces the rows of fgGrid with the lines of every .csv file in the data folder, taken in
+    ''' name order: one row per line, its comma-separated fields in columns 1, 2, 3 and on. Then
+    ''' shows tabShow, hides tabHide and shows the Write Merged File button.
+    ''' </summary>
+    Private Sub mergeDatafiles(ByVal fgGrid As C1FlexGrid, ByVal tabShow As TabControl, ByVal tabHide As TabControl)
+        Try
+            Dim strFiles As New List(Of String)(GetFiles(txtPathtodata.Text, FileIO.SearchOption.SearchTopLevelOnly, "*.csv"))
+            Dim strFile As String
+            Dim strFields() As String
+            Dim j As Integer
+
+            strFiles.Sort()
+
+            With fgGrid
+                .Rows.Count = 1
+
+                For Each strFile In strFiles
+                    FileReader = New System.IO.StreamReader(strFile)
+
+                    Do While FileReader.Peek() <> -1
+                        strFields = FileReader.ReadLine().Split(","c)
+                        .Rows.Count = .Rows.Count + 1
+
+                        For j = 1 To strFields.Length
+                            .Rows(.Rows.Count - 1)(j) = strFields(j - 1)
+                        Next
+                    Loop
+
+                    FileReader.Close()
+                Next
+            End With
+
+            tabHide.Visible = False
+            tabShow.Visible = True
+            CombineRev.Visible = True
+            CombineRev.Enabled = True
+
+        Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Information, "Merge Data")
+        End Try
+
+    End Sub
+
 End Class

@@ -6,6 +6,28 @@ Partial Public Class frmMerge
     Public WithEvents textBoxMergeRev As System.Windows.Forms.RichTextBox
 
     ''' <summary>
+    ''' Shows the merge buttons once Revenue or Expense is chosen.
+    ''' </summary>
+    Private Sub rdoRev_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdoRev.CheckedChanged, rdoExp.CheckedChanged
+        grpDoMerge.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Writes the merged file of the chosen report; expense rows are written only when all pass.
+    ''' </summary>
+    Private Sub CombineRev_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CombineRev.Click
+        If rdoRev.Checked = True Then
+            writeRevenuefile()
+        Else
+            validateExpense()
+
+            If validationpassed = True Then
+                writeExpensefile()
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Checks every expense row for empty fields and exact lengths. It stops at the first problem,
     ''' so one run shows at most one message.
     ''' </summary>
