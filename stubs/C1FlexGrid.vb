@@ -27,16 +27,14 @@ Namespace C1.Win.C1FlexGrid
     End Enum
 
     ''' <summary>
-    ''' The grid's cell styles, kept as the text they were given.
+    ''' The grid's cell styles; this stand-in draws every cell in the DataGridView's own style.
     ''' </summary>
     Public Class CellStyleCollection
-        Private ReadOnly strStyles As String
 
         ''' <summary>
-        ''' Keeps the style text.
+        ''' Takes the style text that the form's resources give, which nothing reads.
         ''' </summary>
         Public Sub New(ByVal strDefinition As String)
-            strStyles = strDefinition
         End Sub
     End Class
 
