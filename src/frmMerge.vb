@@ -278,9 +278,9 @@ Partial Public Class frmMerge
             End With
 
         Catch ex As Exception
-            ' After a failure here the write below still runs, using whatever text was built so
-            ' far.
+            ' After a failure here nothing is written, so no partial file is saved.
             MsgBox(Err.Description, MsgBoxStyle.Information, "Writing Txt File")
+            Exit Sub
 
         End Try
 
@@ -327,12 +327,12 @@ Partial Public Class frmMerge
     End Sub
 
     ''' <summary>
-    ''' Returns True only when the whole text was written and flushed. ErrInfo is ByVal, so the
-    ''' caller's string is never changed.
+    ''' Returns True only when the whole text was written and flushed. On a failure ErrInfo is set
+    ''' to the error's description for the caller's message.
     ''' </summary>
     Function SaveTextToFile(ByVal strData As String,
                          ByVal FullPath As String,
-                      Optional ByVal ErrInfo As String = "") As Boolean
+                      Optional ByRef ErrInfo As String = "") As Boolean
         Try
             Dim bAns As Boolean = False
             Dim objReader As System.IO.StreamWriter
@@ -355,6 +355,7 @@ Partial Public Class frmMerge
 
                 bAns = True
             Catch ex As Exception
+                ErrInfo = Err.Description
                 MsgBox(Err.Description & "Error writing and saving text file", MsgBoxStyle.Information)
             Finally
                 ' Closing the writer also closes objStream, so the second Close has no further
@@ -366,6 +367,7 @@ Partial Public Class frmMerge
         Catch ex As Exception
             ' Reached when the file cannot be opened, for example a bad path or no access. The
             ' function then ends without a Return and gives False.
+            ErrInfo = Err.Description
             MsgBox(Err.Description, MsgBoxStyle.Information, Err.Number)
         End Try
     End Function
@@ -394,8 +396,9 @@ Partial Public Class frmMerge
             End With
 
         Catch ex As Exception
-            ' As in the revenue writer, the save below still runs with any partial text.
+            ' As in the revenue writer, nothing is written after a failure here.
             MsgBox(Err.Description, MsgBoxStyle.Information, "Writing Txt File")
+            Exit Sub
 
         End Try
 

@@ -2,6 +2,7 @@ Public Class SchoolLookupTests
 
     <Theory>
     <InlineData("09C162", "Maple", "004")>
+    <InlineData("64C002", "Albion", "019")>
     <InlineData("99X999", "Not Authorized", "Unknown School")>
     Public Sub ButtonShowsTheSchoolOfTheCode(ByVal strCode As String, ByVal strName As String, ByVal strNumber As String)
         Using drvMerge As New FormDriver
