@@ -335,7 +335,7 @@ Partial Public Class frmMerge
                       Optional ByRef ErrInfo As String = "") As Boolean
         Try
             Dim bAns As Boolean = False
-            Dim objReader As System.IO.StreamWriter
+            Dim objWriter As System.IO.StreamWriter
             Dim objStream As FileStream
             ' FileMode.Create replaces an existing file of the same name or makes a new one.
             objStream = New FileStream(FullPath, FileMode.Create)
@@ -344,13 +344,13 @@ Partial Public Class frmMerge
             objStream.Flush()
             'end of winforCOMMON20007
 
-            objReader = New System.IO.StreamWriter(objStream)
+            objWriter = New System.IO.StreamWriter(objStream)
 
 
             Try
-                objReader.Write(strData)
+                objWriter.Write(strData)
                 'winforCOMMON20007
-                objReader.Flush()
+                objWriter.Flush()
                 'end of winforCOMMON20007
 
                 bAns = True
@@ -360,7 +360,7 @@ Partial Public Class frmMerge
             Finally
                 ' Closing the writer also closes objStream, so the second Close has no further
                 ' effect.
-                objReader.Close()
+                objWriter.Close()
                 objStream.Close()
             End Try
             Return bAns
