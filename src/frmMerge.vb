@@ -59,8 +59,6 @@ Partial Public Class frmMerge
                 Dim strexpsign As String
                 Dim strexpamount As String
 
-                i = .Rows.Count
-
                 ' Row 0 is skipped. If the grid has only that row, the loop never runs and
                 ' validation passes.
                 For i = 1 To .Rows.Count - 1
@@ -85,7 +83,6 @@ Partial Public Class frmMerge
                     strencamt = CStr(.GetData(i, 16))
                     strexpsign = CStr(.GetData(i, 17))
                     strexpamount = CStr(.GetData(i, 18))
-                    strappsign = CStr(.GetData(i, 13))
 
                     '-----------------------year-------------------------
                     If stryear = "" Then
